@@ -54,7 +54,7 @@ Class Empieza
 
     End Sub
 
-    Private Shared Sub AddProperty(ByVal propertyName As String, ByVal defaultValue As String, ByVal propertyType As Type)
+    Friend Shared Sub AddProperty(ByVal propertyName As String, ByVal defaultValue As String, ByVal propertyType As Type)
         ' Add a new setting to the collection.
         Dim providerName As String = "LocalFileSettingsProvider"
         Dim attributeCollection As New SettingsAttributeDictionary()

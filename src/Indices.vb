@@ -5,7 +5,7 @@ Public Class Indices
 
         ' Loaded from the startup folder at construction, so a missing image file makes creating
         ' the form throw.
-        BackgroundImage = Image.FromFile(Application.StartupPath & "\recursos\FondoCIECtr.jpg")
+        BackgroundImage = Image.FromFile(Application.StartupPath & "/recursos/FondoCIECtr.jpg")
     End Sub
 
     Private Sub ButtonSalir_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonSalir.Click
