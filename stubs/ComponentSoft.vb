@@ -50,7 +50,6 @@ Namespace Global.ComponentSoft.Compression
 
         Public Sub Open(ByVal Ruta As String)
             _Archivo = New ZipFile(Ruta)
-            _Cancelado = False
         End Sub
 
         ' Writes each file of the archive under Carpeta, raising Progress after every block written,
