@@ -1,10 +1,7 @@
 Public Class Principal
 
-    Private _ClaveB3 As String
-
     Public Sub New(ByVal ClaveB3 As String)
         Me.InitializeComponent()
-        _ClaveB3 = ClaveB3
         BackgroundImage = Image.FromFile(Application.StartupPath & "/recursos/FondoCIECtr.jpg")
     End Sub
 

@@ -3,6 +3,7 @@ Imports System.ComponentModel
 Public Class PrincipalTests
 
     Private ReadOnly Recursos As String = Application.StartupPath & "/recursos/"
+    Private ReadOnly Carpeta As String = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString("N"))).FullName
 
     ' Mono's shell execute fails on a document that exists with "access denied" (5) and on one that
     ' doesn't with "file not found" (2), so the error tells whether the button's PDF was found.
@@ -43,8 +44,6 @@ Public Class PrincipalTests
 
     <Fact>
     Public Sub InstalarBC3_InstallsTheBC3FileInTheChosenFolder()
-        Dim Carpeta As String = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString("N"))
-        Directory.CreateDirectory(Carpeta)
         Dim Instalar As InstalarBC3 = Nothing
         Using Frm As New Principal("PRUEBA"), V As New Ventanas(Sub(Ventana)
             Ventana.AcceptButton?.PerformClick()
@@ -61,8 +60,6 @@ Public Class PrincipalTests
 
     <Fact>
     Public Sub InstalarBC3_ShowsTheErrorAndClosesWhenTheArchiveIsMissing()
-        Dim Carpeta As String = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString("N"))
-        Directory.CreateDirectory(Carpeta)
         Dim Mensaje As String = Nothing
         Using Frm As New InstalarBC3("NoEsta", "VialesBC3.bc3", Recursos, Carpeta & "\"), V As New Ventanas(Sub(Caja)
             If Ventanas.Mensaje(Caja) Is Nothing Then Return

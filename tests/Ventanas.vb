@@ -1,4 +1,3 @@
-Imports System.Linq
 Imports System.Reflection
 
 ' Answers the windows that the program opens while a test waits on them: a message filter hands
