@@ -35,10 +35,11 @@ Public Class InstalarBC3
             Dim options As New ComponentSoft.IO.TransferOptions(True, True, True, "*.*", ComponentSoft.IO.FileExistsResolveAction.Replace, ComponentSoft.IO.SymlinksResolveAction.JunctionReparsePointFileLink, True)
             Zip1.Password = "ZIP_PASSWORD_PLACEHOLDER"
             Zip1.ExtractAll(_RutaDestino, options)
-            Zip1.Close()
         Catch ex As Exception
             MsgBox(ex.Message)
-            Button1_Click(Nothing, Nothing)
+            e.Cancel = True
+        Finally
+            Zip1.Close()
         End Try
 
     End Sub
@@ -59,7 +60,7 @@ Public Class InstalarBC3
     End Sub
 
     Private Sub BackgroundWorker1_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorker1.RunWorkerCompleted
-        DialogResult = Windows.Forms.DialogResult.OK
+        DialogResult = If(e.Cancelled, Windows.Forms.DialogResult.Cancel, Windows.Forms.DialogResult.OK)
 
     End Sub
 End Class

@@ -88,7 +88,7 @@ Namespace Global.ComponentSoft.Compression
         End Sub
 
         Public Sub Close()
-            _Archivo.Close()
+            If _Archivo IsNot Nothing Then _Archivo.Close()
         End Sub
 
         Public Sub Cancel()

@@ -61,13 +61,15 @@ Public Class PrincipalTests
     <Fact>
     Public Sub InstalarBC3_ShowsTheErrorAndClosesWhenTheArchiveIsMissing()
         Dim Mensaje As String = Nothing
+        Dim Resultado As DialogResult
         Using Frm As New InstalarBC3("NoEsta", "VialesBC3.bc3", Recursos, Carpeta & "\"), V As New Ventanas(Sub(Caja)
             If Ventanas.Mensaje(Caja) Is Nothing Then Return
             Mensaje = Ventanas.Mensaje(Caja)
             Ventanas.Cerrar(Caja)
         End Sub)
-            Frm.ShowDialog()
+            Resultado = Frm.ShowDialog()
         End Using
+        Assert.Equal(DialogResult.Cancel, Resultado)
         Assert.Contains("NoEsta", Mensaje)
         Assert.Empty(Directory.GetFiles(Carpeta))
     End Sub
