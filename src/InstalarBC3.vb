@@ -14,7 +14,7 @@ Public Class InstalarBC3
         _RutaDestino = RutaDestino
     End Sub
 
-    Private Sub InstalarHTML_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown
+    Private Sub InstalarBC3_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown
         ' Starting on Shown keeps the dialog visible before extraction begins.
         Me.BackgroundWorker1.RunWorkerAsync()
 
