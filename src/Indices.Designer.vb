@@ -26,7 +26,7 @@ Partial Class Indices
         Me.ButtonSalir = New System.Windows.Forms.Button
         Me.ButtonMAteriales = New System.Windows.Forms.Button
         Me.ButtonMaquinaria = New System.Windows.Forms.Button
-        Me.ButtonAuxiliares = New System.Windows.Forms.Button
+        Me.ButtonUnitariosCompuestos = New System.Windows.Forms.Button
         Me.ButtonDescompuestos = New System.Windows.Forms.Button
         Me.Button1 = New System.Windows.Forms.Button
         Me.Button2 = New System.Windows.Forms.Button
@@ -74,19 +74,19 @@ Partial Class Indices
         Me.ButtonMaquinaria.Text = "MAQUINARIA"
         Me.ButtonMaquinaria.UseVisualStyleBackColor = False
         '
-        'ButtonAuxiliares
+        'ButtonUnitariosCompuestos
         '
-        Me.ButtonAuxiliares.BackColor = System.Drawing.Color.LightGray
-        Me.ButtonAuxiliares.FlatAppearance.BorderColor = System.Drawing.Color.DarkGray
-        Me.ButtonAuxiliares.FlatAppearance.MouseOverBackColor = System.Drawing.Color.Silver
-        Me.ButtonAuxiliares.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.ButtonAuxiliares.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ButtonAuxiliares.Location = New System.Drawing.Point(279, 448)
-        Me.ButtonAuxiliares.Name = "ButtonAuxiliares"
-        Me.ButtonAuxiliares.Size = New System.Drawing.Size(249, 32)
-        Me.ButtonAuxiliares.TabIndex = 4
-        Me.ButtonAuxiliares.Text = "PRECIOS UNIT. COMP."
-        Me.ButtonAuxiliares.UseVisualStyleBackColor = False
+        Me.ButtonUnitariosCompuestos.BackColor = System.Drawing.Color.LightGray
+        Me.ButtonUnitariosCompuestos.FlatAppearance.BorderColor = System.Drawing.Color.DarkGray
+        Me.ButtonUnitariosCompuestos.FlatAppearance.MouseOverBackColor = System.Drawing.Color.Silver
+        Me.ButtonUnitariosCompuestos.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.ButtonUnitariosCompuestos.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.ButtonUnitariosCompuestos.Location = New System.Drawing.Point(279, 448)
+        Me.ButtonUnitariosCompuestos.Name = "ButtonUnitariosCompuestos"
+        Me.ButtonUnitariosCompuestos.Size = New System.Drawing.Size(249, 32)
+        Me.ButtonUnitariosCompuestos.TabIndex = 4
+        Me.ButtonUnitariosCompuestos.Text = "PRECIOS UNIT. COMP."
+        Me.ButtonUnitariosCompuestos.UseVisualStyleBackColor = False
         '
         'ButtonDescompuestos
         '
@@ -140,7 +140,7 @@ Partial Class Indices
         Me.Controls.Add(Me.Button2)
         Me.Controls.Add(Me.Button1)
         Me.Controls.Add(Me.ButtonDescompuestos)
-        Me.Controls.Add(Me.ButtonAuxiliares)
+        Me.Controls.Add(Me.ButtonUnitariosCompuestos)
         Me.Controls.Add(Me.ButtonMaquinaria)
         Me.Controls.Add(Me.ButtonMAteriales)
         Me.Controls.Add(Me.ButtonSalir)
@@ -152,7 +152,7 @@ Partial Class Indices
     End Sub
     Friend WithEvents ButtonMAteriales As System.Windows.Forms.Button
     Friend WithEvents ButtonMaquinaria As System.Windows.Forms.Button
-    Friend WithEvents ButtonAuxiliares As System.Windows.Forms.Button
+    Friend WithEvents ButtonUnitariosCompuestos As System.Windows.Forms.Button
     Friend WithEvents ButtonDescompuestos As System.Windows.Forms.Button
     Friend WithEvents Button1 As System.Windows.Forms.Button
     Friend WithEvents Button2 As System.Windows.Forms.Button

@@ -25,7 +25,7 @@ Public Class Indices
 
     End Sub
 
-    Private Sub ButtonAuxiliares_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonAuxiliares.Click
+    Private Sub ButtonUnitariosCompuestos_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonUnitariosCompuestos.Click
         Process.Start(Application.StartupPath & "\recursos\INDICE_unitarios compuestos-V.pdf")
 
     End Sub

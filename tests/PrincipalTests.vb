@@ -24,7 +24,7 @@ Public Class PrincipalTests
             If Ind Is Nothing Then Return
             Resultados.Add(If(Ind.BackgroundImage Is Nothing, "sin fondo", "fondo"))
             For Each Par In {Tuple.Create(Ind.ButtonMAteriales, "materiales"), Tuple.Create(Ind.ButtonMaquinaria, "maquinaria"),
-                             Tuple.Create(Ind.ButtonDescompuestos, "unitarios"), Tuple.Create(Ind.ButtonAuxiliares, "unitarios compuestos"),
+                             Tuple.Create(Ind.ButtonDescompuestos, "unitarios"), Tuple.Create(Ind.ButtonUnitariosCompuestos, "unitarios compuestos"),
                              Tuple.Create(Ind.Button1, "mano obra"), Tuple.Create(Ind.Button2, "auxiliares")}
                 Dim Pdf As String = Recursos & "INDICE_" & Par.Item2 & "-V.pdf"
                 Dim ConPdf As Integer = ErrorAlAbrir(Par.Item1)
