@@ -61,11 +61,10 @@ Class Empieza
         Dim attribute As New UserScopedSettingAttribute()
         attributeCollection.Add(attribute.TypeId, attribute)
 
-        Dim settingToAdd As New SettingsProperty( _
-            New SettingsProperty(propertyName, propertyType, _
+        Dim settingToAdd As New SettingsProperty(propertyName, propertyType, _
                 My.Settings.Providers(providerName), False, _
                 defaultValue, SettingsSerializeAs.String, _
-                attributeCollection, False, False))
+                attributeCollection, False, False)
 
         My.Settings.Properties.Add(settingToAdd)
     End Sub
