@@ -66,14 +66,14 @@ Namespace Global.ComponentSoft.Compression
                 If Not Entrada.IsFile Then Continue For
                 Dim Destino As String = Path.Combine(Carpeta, Entrada.Name)
                 Directory.CreateDirectory(Path.GetDirectoryName(Destino))
-                Using Entrada2 As Stream = _Archivo.GetInputStream(Entrada), Salida As Stream = File.Create(Destino)
-                    Dim Leidos As Integer = Entrada2.Read(Bloque, 0, Bloque.Length)
+                Using Datos As Stream = _Archivo.GetInputStream(Entrada), Salida As Stream = File.Create(Destino)
+                    Dim Leidos As Integer = Datos.Read(Bloque, 0, Bloque.Length)
                     While Leidos > 0
                         If _Cancelado Then Return
                         Salida.Write(Bloque, 0, Leidos)
                         Hecho += Leidos
                         AvisarProgreso(New ComponentSoft.IO.FileSystemProgressEventArgs(Total, Hecho))
-                        Leidos = Entrada2.Read(Bloque, 0, Bloque.Length)
+                        Leidos = Datos.Read(Bloque, 0, Bloque.Length)
                     End While
                 End Using
             Next
